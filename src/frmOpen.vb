@@ -137,4 +137,10 @@ Public Class frmOpen
 
 
     End Sub
+
+    Private Sub RestartfrmOpen()
+        ''Show the list again as the database now holds it
+        Me.QryPuzzleNamesTableAdapter.Fill(Me.Pzl_DataSet.qryPuzzleNames)
+        UpdateFoundList()
+    End Sub
 End Class
