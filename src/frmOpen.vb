@@ -9,11 +9,10 @@ Public Class frmOpen
     Private Sub QryPuzzleNamesDataGridView_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles QryPuzzleNamesDataGridView.Click
         ''Display data in tblPuzzles data grid
         Dim MyFilter As String
-        Dim MyRows() As DataRow
         ' Cells(0) is the hidden PuzzleID column; for ID 7 the filter reads "PuzzleID = 7".
         MyFilter = "PuzzleID = " & QryPuzzleNamesDataGridView.CurrentRow.Cells(0).Value
-        MyRows = Pzl_DataSet.Tables("tblPuzzles").Select(MyFilter)
-        TblPuzzlesDataGridView.DataSource = MyRows
+        TblPuzzlesBindingSource.Filter = MyFilter
+        TblPuzzlesDataGridView.DataSource = TblPuzzlesBindingSource
 
         ''Update found words list
         UpdateFoundList()
@@ -51,6 +50,7 @@ Public Class frmOpen
     Private Function OpenPuzzle()
         ''Display puzzle on play screen
         OpenPuzzle = True
+        frmPlay.TblPuzzlesTableAdapter.Fill(frmPlay.Pzl_DataSet.tblPuzzles)
         frmPlay.TblPuzzlesBindingSource.Filter = "PuzzleID=" & QryPuzzleNamesDataGridView.CurrentRow.Cells(0).Value
         frmPlay.TblPuzzlesBindingSource.MoveFirst()
         Dim ctrlTextBox As Control
@@ -102,6 +102,11 @@ Public Class frmOpen
     End Sub
 
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
+        Dim myRow As pzl_DataSet.tblPuzzlesRow
+        ''Clear the selected puzzle's found words
+        myRow = Me.Pzl_DataSet.tblPuzzles.FindByPuzzleID(QryPuzzleNamesDataGridView.CurrentRow.Cells(0).Value)
+        myRow.FourFound = ""
+        myRow.FiveFound = ""
         ''Update grid view to clear include found words
         TblPuzzlesDataGridView.CurrentRow.Cells(1).Value = ""
         TblPuzzlesDataGridView.CurrentRow.Cells(2).Value = ""

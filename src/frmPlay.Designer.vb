@@ -110,7 +110,7 @@ Partial Class frmPlay
         Me.lstFive.BackColor = System.Drawing.Color.FromArgb(CType(CType(247, Byte), Integer), CType(CType(247, Byte), Integer), CType(CType(247, Byte), Integer))
         Me.lstFive.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.lstFive.Cursor = System.Windows.Forms.Cursors.Arrow
-        Me.lstFive.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblPuzzlesBindingSource, "FiveFound", True))
+        Me.lstFive.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblPuzzlesBindingSource, "FiveFound", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.lstFive.Font = New System.Drawing.Font("Papyrus", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lstFive.Location = New System.Drawing.Point(609, 243)
         Me.lstFive.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
@@ -138,7 +138,7 @@ Partial Class frmPlay
         Me.lstFour.BackColor = System.Drawing.Color.FromArgb(CType(CType(247, Byte), Integer), CType(CType(247, Byte), Integer), CType(CType(247, Byte), Integer))
         Me.lstFour.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.lstFour.Cursor = System.Windows.Forms.Cursors.Arrow
-        Me.lstFour.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblPuzzlesBindingSource, "FourFound", True))
+        Me.lstFour.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblPuzzlesBindingSource, "FourFound", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.lstFour.Font = New System.Drawing.Font("Papyrus", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lstFour.Location = New System.Drawing.Point(441, 245)
         Me.lstFour.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
@@ -571,7 +571,7 @@ Partial Class frmPlay
         Me.txtAvailableFour.BackColor = System.Drawing.Color.FromArgb(CType(CType(247, Byte), Integer), CType(CType(247, Byte), Integer), CType(CType(247, Byte), Integer))
         Me.txtAvailableFour.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.txtAvailableFour.Cursor = System.Windows.Forms.Cursors.Arrow
-        Me.txtAvailableFour.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblPuzzlesBindingSource, "FourLtrWords", True))
+        Me.txtAvailableFour.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblPuzzlesBindingSource, "FourLtrWords", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.txtAvailableFour.ForeColor = System.Drawing.Color.FromArgb(CType(CType(247, Byte), Integer), CType(CType(247, Byte), Integer), CType(CType(247, Byte), Integer))
         Me.txtAvailableFour.Location = New System.Drawing.Point(342, 390)
         Me.txtAvailableFour.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
@@ -586,7 +586,7 @@ Partial Class frmPlay
         Me.txtAvailableFive.BackColor = System.Drawing.Color.FromArgb(CType(CType(247, Byte), Integer), CType(CType(247, Byte), Integer), CType(CType(247, Byte), Integer))
         Me.txtAvailableFive.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.txtAvailableFive.Cursor = System.Windows.Forms.Cursors.Arrow
-        Me.txtAvailableFive.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblPuzzlesBindingSource, "FiveLtrWords", True))
+        Me.txtAvailableFive.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblPuzzlesBindingSource, "FiveLtrWords", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.txtAvailableFive.ForeColor = System.Drawing.Color.FromArgb(CType(CType(247, Byte), Integer), CType(CType(247, Byte), Integer), CType(CType(247, Byte), Integer))
         Me.txtAvailableFive.Location = New System.Drawing.Point(394, 340)
         Me.txtAvailableFive.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
