@@ -202,7 +202,7 @@ Partial Class dlgPurchase
         '
         Me.hidSerNo.AutoSize = True
         Me.hidSerNo.BackColor = System.Drawing.Color.Transparent
-        Me.hidSerNo.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysAuthorizationBindingSource, "serno", True))
+        Me.hidSerNo.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysAuthorizationBindingSource, "serno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.hidSerNo.ForeColor = System.Drawing.Color.Transparent
         Me.hidSerNo.Location = New System.Drawing.Point(199, 201)
         Me.hidSerNo.Name = "hidSerNo"

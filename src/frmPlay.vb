@@ -250,7 +250,8 @@ Exit_Function:
 
 
     Private Sub frmPlay_Shown(sender As Object, e As System.EventArgs) Handles MyBase.Shown
-
+        ' While no serial is stored, the purchase dialog shows over the game window.
+        If lblAuthorization.Text = "" Then dlgPurchase.ShowDialog()
     End Sub
 
     Private Sub AboutStarWordToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AboutStarWordToolStripMenuItem.Click, AboutStarWordToolStripMenuItem1.Click
