@@ -81,15 +81,15 @@ Public Class frmHint
         TotFive = Split(hidFiveHints.Text, ",")
 
         'Display the hints
-        txtFourHints.Text = Mid(StrConv(TotFour(0), vbUpperCase), 1, Ltrs) & LbkFour
-        ' Items after the first come after ", " and so begin with a space, hence Trim; the first
-        ' item has no leading space.
+        txtFourHints.Text = Mid(StrConv(Trim(TotFour(0)), vbUpperCase), 1, Ltrs) & LbkFour
+        ' Items that came after ", " in the puzzle's list begin with a space, hence Trim; so does
+        ' the first item once the puzzle's first word is found.
         For x = 1 To UBound(TotFour)
             txtFourHints.Text = txtFourHints.Text & vbNewLine & Mid(StrConv(Trim(TotFour(x)), vbUpperCase), 1, Ltrs) & LbkFour
         Next
 
 
-        txtFiveHints.Text = Mid(StrConv(TotFive(0), vbUpperCase), 1, Ltrs) & LbkFive
+        txtFiveHints.Text = Mid(StrConv(Trim(TotFive(0)), vbUpperCase), 1, Ltrs) & LbkFive
         For y = 1 To UBound(TotFive)
             txtFiveHints.Text = txtFiveHints.Text & vbNewLine & Mid(StrConv(Trim(TotFive(y)), vbUpperCase), 1, Ltrs) & LbkFive
         Next
