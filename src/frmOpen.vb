@@ -94,7 +94,8 @@ Public Class frmOpen
 
     End Function
     Private Sub QryPuzzleNamesDataGridView_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles QryPuzzleNamesDataGridView.DoubleClick
-        OpenPuzzle()
+        ' Opening closes this form, so it waits until the grid has finished with the double-click.
+        Me.BeginInvoke(New MethodInvoker(Sub() OpenPuzzle()))
     End Sub
 
     Private Sub btnOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpen.Click
