@@ -10,10 +10,17 @@ Public Class PlayTests
     End Sub
 
     <Fact>
-    Public Sub OpenPuzzlePutsItOnThePlayScreen()
-        Dim play As frmPlay = OpenPuzzle(1)
+    Public Sub DoubleClickedPuzzleIsPutOnThePlayScreen()
+        Dim play As frmPlay = StartGame()
+        play.btnOpen.PerformClick()
+        SelectPuzzle(1)
+        GetType(DataGridView).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(MyProject.Forms.frmOpen.QryPuzzleNamesDataGridView, {EventArgs.Empty})
+        WaitFor(Function() play.lbl13.Visible)
         Assert.Equal("GARDENPLUMTIS", String.Concat(Enumerable.Range(1, 13).Select(Function(i) play.Controls("lbl" & i).Text)))
         Assert.True(play.lbl13.Visible)
+        ' Mono draws no text in a label that scaling has made lower than its font
+        Assert.Equal(31, play.lbl1.Height)
+        Assert.Equal(18, play.lblFourCount.Height)
         Assert.Equal("0 of 105 found", play.lblFourCount.Text)
         Assert.Equal("0 of 76 found", play.lblFiveCount.Text)
         Assert.True(play.btnPrint.Visible AndAlso play.btnHint.Enabled AndAlso play.btnCheat.Enabled)
