@@ -50,7 +50,7 @@ Partial Class frmPrint
         Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.btnPrint})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip1.Name = "ToolStrip1"
-        Me.ToolStrip1.Size = New System.Drawing.Size(640, 26)
+        Me.ToolStrip1.Size = New System.Drawing.Size(430, 26)
         Me.ToolStrip1.TabIndex = 0
         '
         'btnPrint
@@ -66,7 +66,7 @@ Partial Class frmPrint
         '
         'lstFour
         '
-        Me.lstFour.Location = New System.Drawing.Point(441, 245)
+        Me.lstFour.Location = New System.Drawing.Point(40, 480)
         Me.lstFour.Multiline = True
         Me.lstFour.Name = "lstFour"
         Me.lstFour.Size = New System.Drawing.Size(132, 60)
@@ -75,7 +75,7 @@ Partial Class frmPrint
         '
         'lstFive
         '
-        Me.lstFive.Location = New System.Drawing.Point(441, 315)
+        Me.lstFive.Location = New System.Drawing.Point(240, 480)
         Me.lstFive.Multiline = True
         Me.lstFive.Name = "lstFive"
         Me.lstFive.Size = New System.Drawing.Size(132, 60)
@@ -85,7 +85,7 @@ Partial Class frmPrint
         'TextBox1
         '
         Me.TextBox1.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.TextBox1.Location = New System.Drawing.Point(441, 145)
+        Me.TextBox1.Location = New System.Drawing.Point(40, 445)
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.ReadOnly = True
         Me.TextBox1.Size = New System.Drawing.Size(180, 25)
@@ -94,7 +94,7 @@ Partial Class frmPrint
         'TextBox2
         '
         Me.TextBox2.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.TextBox2.Location = New System.Drawing.Point(441, 185)
+        Me.TextBox2.Location = New System.Drawing.Point(240, 445)
         Me.TextBox2.Name = "TextBox2"
         Me.TextBox2.ReadOnly = True
         Me.TextBox2.Size = New System.Drawing.Size(180, 25)
@@ -221,7 +221,7 @@ Partial Class frmPrint
         '
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.White
-        Me.ClientSize = New System.Drawing.Size(640, 450)
+        Me.ClientSize = New System.Drawing.Size(430, 480)
         Me.Controls.Add(Me.lbl13)
         Me.Controls.Add(Me.lbl12)
         Me.Controls.Add(Me.lbl11)
