@@ -14,6 +14,15 @@ Public Class PrintTests
         Do Until (Directory.Exists(pdfFolder) AndAlso Directory.GetFiles(pdfFolder, "*.pdf").Length > before) OrElse Now > limit
             Threading.Thread.Sleep(200)
         Loop
-        Assert.True(Directory.GetFiles(pdfFolder, "*.pdf").Length > before)
+        Dim pdf As String = Directory.GetFiles(pdfFolder, "*.pdf").OrderBy(Function(f) File.GetLastWriteTime(f)).Last()
+        Dim text As String = ""
+        Do Until text.Contains("5 Letter Words") OrElse Now > limit
+            Threading.Thread.Sleep(200)
+            Dim reader As Process = Process.Start(New ProcessStartInfo("pdftotext", """" & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            text = reader.StandardOutput.ReadToEnd()
+            reader.WaitForExit()
+        Loop
+        Assert.Contains("113 - 4 Letter Words", text)
+        Assert.Contains("73 - 5 Letter Words", text)
     End Sub
 End Class
