@@ -149,7 +149,8 @@ Public Class frmDictionary
 
     End Function
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
-        Me.Close()
+        ' Closes after the toolbar has finished with the click or key.
+        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
     End Sub
 
     Private Function AddToCurrentPuzzle(ByVal WrdType As Short)

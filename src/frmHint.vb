@@ -3,7 +3,8 @@ Public Class frmHint
     Public HintCount As Short  'Tracks the number of letters we've shown in hints
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
-        Me.Close()
+        ' Closes after the toolbar has finished with the click or key.
+        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
     End Sub
 
 

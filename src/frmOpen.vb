@@ -99,7 +99,8 @@ Public Class frmOpen
     End Sub
 
     Private Sub btnOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpen.Click
-        OpenPuzzle()
+        ' Opening closes this form, so it waits until the toolbar has finished with the click or key.
+        Me.BeginInvoke(New MethodInvoker(Sub() OpenPuzzle()))
     End Sub
 
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click

@@ -31,8 +31,9 @@ Friend Module Game
         Dim play As frmPlay = StartGame()
         play.btnOpen.PerformClick()
         SelectPuzzle(listRow)
-        MyProject.Forms.frmOpen.btnOpen.PerformClick()
-        Application.DoEvents()
+        Dim open As frmOpen = MyProject.Forms.frmOpen
+        open.btnOpen.PerformClick()
+        WaitFor(Function() open.IsDisposed)
         Return play
     End Function
 

@@ -28,7 +28,9 @@ Public Class MakeTests
         Dim play As frmPlay = MyProject.Forms.frmPlay
         play.btnOpen.PerformClick()
         SelectPuzzle(2)
-        MyProject.Forms.frmOpen.btnOpen.PerformClick()
+        Dim open As frmOpen = MyProject.Forms.frmOpen
+        open.btnOpen.PerformClick()
+        WaitFor(Function() open.IsDisposed)
         Assert.Equal("S", play.lbl1.Text)
         Assert.Equal("0 of 98 found", play.lblFourCount.Text)
         play.txtWIP.Text = "word"

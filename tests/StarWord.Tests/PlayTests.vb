@@ -68,6 +68,7 @@ Public Class PlayTests
         Assert.Equal("0 of 113 found", open.lblFourCount.Text)
         Assert.Equal("", Query("SELECT FourFound || FiveFound FROM tblPuzzles WHERE PuzzleID = 1"))
         open.btnOpen.PerformClick()
+        WaitFor(Function() open.IsDisposed)
         Assert.Equal("", play.lstFour.Text)
         Assert.Equal("0 of 113 found", play.lblFourCount.Text)
     End Sub
