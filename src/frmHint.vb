@@ -84,14 +84,15 @@ Public Class frmHint
         'Display the hints
         txtFourHints.Text = Mid(StrConv(Trim(TotFour(0)), vbUpperCase), 1, Ltrs) & LbkFour
         ' Items that came after ", " in the puzzle's list begin with a space, hence Trim; so does
-        ' the first item once the puzzle's first word is found.
-        For x = 1 To UBound(TotFour)
+        ' the first item once the puzzle's first word is found. The hidden text ends with ", ", so
+        ' the last item is blank and is not shown.
+        For x = 1 To UBound(TotFour) - 1
             txtFourHints.Text = txtFourHints.Text & vbNewLine & Mid(StrConv(Trim(TotFour(x)), vbUpperCase), 1, Ltrs) & LbkFour
         Next
 
 
         txtFiveHints.Text = Mid(StrConv(Trim(TotFive(0)), vbUpperCase), 1, Ltrs) & LbkFive
-        For y = 1 To UBound(TotFive)
+        For y = 1 To UBound(TotFive) - 1
             txtFiveHints.Text = txtFiveHints.Text & vbNewLine & Mid(StrConv(Trim(TotFive(y)), vbUpperCase), 1, Ltrs) & LbkFive
         Next
 

@@ -61,6 +61,8 @@ Public Class DictionaryTests
         Dim lines() As String = Split(hint.txtFourHints.Text, vbNewLine)
         Assert.Equal("A___", lines(0))
         Assert.Equal(112, lines.Count(Function(l) l Like "[A-Z]___"))
+        Assert.Equal(112, lines.Length)
+        Assert.Equal("T____", Split(hint.txtFiveHints.Text, vbNewLine).Last())
         hint.btnAddFour.PerformClick()
         Assert.Equal("AL__", Split(hint.txtFourHints.Text, vbNewLine)(0))
         Assert.Equal("AC___", Split(hint.txtFiveHints.Text, vbNewLine)(0))
