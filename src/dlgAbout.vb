@@ -2,9 +2,13 @@ Public Class dlgAbout
     Public p As New Process
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        ' Opens Internet Explorer, not the default browser; keep this URL matching
-        ' LinkLabel1.Text.
-        p = System.Diagnostics.Process.Start("IExplore.exe", "http://www.calbevex.example")
+        ' Opens Internet Explorer, or the default browser where it is missing; keep this URL
+        ' matching LinkLabel1.Text.
+        Try
+            p = System.Diagnostics.Process.Start("IExplore.exe", "http://www.calbevex.example")
+        Catch ex As System.ComponentModel.Win32Exception
+            p = System.Diagnostics.Process.Start("http://www.calbevex.example")
+        End Try
         Me.Close()
     End Sub
 

@@ -56,7 +56,12 @@ Public Class dlgPurchase
     End Sub
 
     Private Sub linkPurchase_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles linkPurchase.LinkClicked
-        p = Process.Start("IExplore.exe", "http://www.calbevex.com")
+        ' Internet Explorer, or the default browser where it is missing.
+        Try
+            p = Process.Start("IExplore.exe", "http://www.calbevex.com")
+        Catch ex As System.ComponentModel.Win32Exception
+            p = Process.Start("http://www.calbevex.com")
+        End Try
         Me.Close()
     End Sub
 End Class
