@@ -19,10 +19,10 @@ Public Class KeyTests
         Application.Run(running)
     End Sub
 
-    Private Shared Function ClickAt(ByVal target As Func(Of Control)) As Action
+    Private Shared Function ClickAt(ByVal target As Func(Of Control), Optional ByVal click As String = " click 1") As Action
         Return Sub()
                    Dim p As Drawing.Point = target().PointToScreen(New Drawing.Point(target().Width \ 2, 10))
-                   Process.Start("xdotool", "mousemove " & p.X & " " & p.Y & " click 1").WaitForExit()
+                   Process.Start("xdotool", "mousemove " & p.X & " " & p.Y & click).WaitForExit()
                End Sub
     End Function
 
@@ -30,9 +30,14 @@ Public Class KeyTests
         Return Sub() Process.Start("xdotool", xdotoolArguments).WaitForExit()
     End Function
 
-    ''' <summary>Alt held down while the key is pressed, each in its own turn of the loop.</summary>
+    ''' <summary>
+    ''' Alt held down while the key is pressed, each in its own turn of the loop. The key closes its
+    ''' form; with no window manager the keyboard then goes to the window under the pointer, so the
+    ''' pointer is moved onto the play screen, where a window manager would put the focus, before Alt
+    ''' is let go.
+    ''' </summary>
     Private Shared Function AltKey(ByVal key As String) As Action()
-        Return {Press("keydown alt"), Press("key " & key), Press("keyup alt")}
+        Return {Press("keydown alt"), Press("key " & key), ClickAt(Function() MyProject.Forms.frmPlay.lstFour, ""), Press("keyup alt")}
     End Function
 
     <Fact>
