@@ -6,9 +6,12 @@ Public Class frmOpen
         UpdateFoundList()
     End Sub
 
-    Private Sub QryPuzzleNamesDataGridView_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles QryPuzzleNamesDataGridView.Click
+    Private Sub QryPuzzleNamesDataGridView_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles QryPuzzleNamesDataGridView.Click, QryPuzzleNamesDataGridView.KeyUp
         ''Display data in tblPuzzles data grid
+        ' KeyUp: the arrow keys choose a puzzle as a click does.
         Dim MyFilter As String
+        ' With no puzzles left the list has no current row.
+        If QryPuzzleNamesDataGridView.CurrentRow Is Nothing Then Exit Sub
         ' Cells(0) is the hidden PuzzleID column; for ID 7 the filter reads "PuzzleID = 7".
         MyFilter = "PuzzleID = " & QryPuzzleNamesDataGridView.CurrentRow.Cells(0).Value
         TblPuzzlesBindingSource.Filter = MyFilter
@@ -23,6 +26,7 @@ Public Class frmOpen
         Dim myTotalFiveLtrCount As Int16
         Dim myFourLtrCount As Int16
         Dim myFiveLtrCount As Int16
+        If QryPuzzleNamesDataGridView.CurrentRow Is Nothing Then Return False
         ' Indexes follow the designer's column order: 15 and 16 hold the word totals, 17 and 18
         ' the found lists. Reordering the columns breaks them.
         myTotalFourLtrCount = QryPuzzleNamesDataGridView.CurrentRow.Cells(15).Value
@@ -49,6 +53,7 @@ Public Class frmOpen
     End Function
     Private Function OpenPuzzle()
         ''Display puzzle on play screen
+        If QryPuzzleNamesDataGridView.CurrentRow Is Nothing Then Return False
         OpenPuzzle = True
         frmPlay.TblPuzzlesTableAdapter.Fill(frmPlay.Pzl_DataSet.tblPuzzles)
         frmPlay.TblPuzzlesBindingSource.Filter = "PuzzleID=" & QryPuzzleNamesDataGridView.CurrentRow.Cells(0).Value
@@ -105,6 +110,7 @@ Public Class frmOpen
 
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         Dim myRow As pzl_DataSet.tblPuzzlesRow
+        If QryPuzzleNamesDataGridView.CurrentRow Is Nothing Then Exit Sub
         ''Clear the selected puzzle's found words
         myRow = Me.Pzl_DataSet.tblPuzzles.FindByPuzzleID(QryPuzzleNamesDataGridView.CurrentRow.Cells(0).Value)
         myRow.FourFound = ""
@@ -127,6 +133,7 @@ Public Class frmOpen
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         Dim myRow As pzl_DataSet.tblPuzzlesRow
         Dim myDelete As MsgBoxResult
+        If QryPuzzleNamesDataGridView.CurrentRow Is Nothing Then Exit Sub
 
         ' DefaultButton2 makes No the default, so pressing Enter does not delete.
         myDelete = MsgBox("Are you sure you want to delete this puzzle?" _

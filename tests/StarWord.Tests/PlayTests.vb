@@ -64,6 +64,12 @@ Public Class PlayTests
         SelectPuzzle(0)
         Assert.Equal("1 of 113 found", open.lblFourCount.Text)
         Assert.Equal("bake", open.TblPuzzlesDataGridView.Rows(0).Cells(1).Value)
+        ' Down arrow to Puzzle 2 and Clear: Puzzle 1 keeps its words.
+        open.QryPuzzleNamesDataGridView.CurrentCell = open.QryPuzzleNamesDataGridView.Rows(1).Cells(1)
+        GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(open.QryPuzzleNamesDataGridView, {New KeyEventArgs(Keys.Down)})
+        open.btnClear.PerformClick()
+        Assert.Equal("bake", Query("SELECT FourFound FROM tblPuzzles WHERE PuzzleID = 1"))
+        SelectPuzzle(0)
         open.btnClear.PerformClick()
         Assert.Equal("0 of 113 found", open.lblFourCount.Text)
         Assert.Equal("", Query("SELECT FourFound || FiveFound FROM tblPuzzles WHERE PuzzleID = 1"))
@@ -83,5 +89,17 @@ Public Class PlayTests
         Assert.Equal(1L, Query("SELECT COUNT(*) FROM tblPuzzles"))
         Assert.Null(Query("SELECT PuzzleID FROM tblPuzzles WHERE PuzzleID = 2"))
         Assert.Equal(1, MyProject.Forms.frmOpen.QryPuzzleNamesDataGridView.Rows.Count)
+        ' The last puzzle goes too; the empty list's buttons and clicks then do nothing.
+        SelectPuzzle(0)
+        AnswerMsgBox("Yes")
+        Dim open As frmOpen = MyProject.Forms.frmOpen
+        open.btnDelete.PerformClick()
+        Assert.Equal(0L, Query("SELECT COUNT(*) FROM tblPuzzles"))
+        Click(open.QryPuzzleNamesDataGridView)
+        open.btnClear.PerformClick()
+        open.btnDelete.PerformClick()
+        open.btnOpen.PerformClick()
+        Application.DoEvents()
+        Assert.True(open.Visible)
     End Sub
 End Class
