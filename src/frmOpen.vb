@@ -1,5 +1,5 @@
 Public Class frmOpen
-    Private Sub frmOpenPuzzle_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmOpen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ''update data grids
         Me.TblPuzzlesTableAdapter.Fill(Me.Pzl_DataSet.tblPuzzles)
         Me.QryPuzzleNamesTableAdapter.Fill(Me.Pzl_DataSet.qryPuzzleNames)
